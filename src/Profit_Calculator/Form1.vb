@@ -32,7 +32,7 @@ Public Class Form1
         ' The relative name is resolved against the current working directory.
         If File.Exists("resources.resx") Then
 
-            myrsxResSet = New ResXResourceSet("Resources.resx")
+            myrsxResSet = New ResXResourceSet("resources.resx")
             strSOFTWARENAME = myrsxResSet.GetString("txtName")
             strCompanyName = myrsxResSet.GetString("txtCompanyName")
             ' GetObject returns Object. A missing key gives Nothing, which converts to False.
