@@ -198,7 +198,7 @@ Partial Class Form1
         Me.lblProfitMargin.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblProfitMargin.Location = New System.Drawing.Point(195, 166)
         Me.lblProfitMargin.Name = "lblProfitMargin"
-        Me.lblProfitMargin.Size = New System.Drawing.Size(119, 17)
+        Me.lblProfitMargin.Size = New System.Drawing.Size(119, 19)
         Me.lblProfitMargin.TabIndex = 41
         Me.lblProfitMargin.Text = "0%"
         Me.lblProfitMargin.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -226,7 +226,7 @@ Partial Class Form1
         Me.lblNetProfit.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblNetProfit.Location = New System.Drawing.Point(195, 133)
         Me.lblNetProfit.Name = "lblNetProfit"
-        Me.lblNetProfit.Size = New System.Drawing.Size(119, 17)
+        Me.lblNetProfit.Size = New System.Drawing.Size(119, 19)
         Me.lblNetProfit.TabIndex = 39
         Me.lblNetProfit.Text = "$0"
         Me.lblNetProfit.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -245,7 +245,7 @@ Partial Class Form1
         Me.lblAdvertisingCost.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblAdvertisingCost.Location = New System.Drawing.Point(195, 100)
         Me.lblAdvertisingCost.Name = "lblAdvertisingCost"
-        Me.lblAdvertisingCost.Size = New System.Drawing.Size(119, 17)
+        Me.lblAdvertisingCost.Size = New System.Drawing.Size(119, 19)
         Me.lblAdvertisingCost.TabIndex = 37
         Me.lblAdvertisingCost.Text = "$0"
         Me.lblAdvertisingCost.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -273,7 +273,7 @@ Partial Class Form1
         Me.lblNumberOfCustomers.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblNumberOfCustomers.Location = New System.Drawing.Point(195, 67)
         Me.lblNumberOfCustomers.Name = "lblNumberOfCustomers"
-        Me.lblNumberOfCustomers.Size = New System.Drawing.Size(119, 17)
+        Me.lblNumberOfCustomers.Size = New System.Drawing.Size(119, 19)
         Me.lblNumberOfCustomers.TabIndex = 35
         Me.lblNumberOfCustomers.Text = "0"
         Me.lblNumberOfCustomers.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -283,7 +283,7 @@ Partial Class Form1
         Me.lblNumberOfLeads.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblNumberOfLeads.Location = New System.Drawing.Point(195, 34)
         Me.lblNumberOfLeads.Name = "lblNumberOfLeads"
-        Me.lblNumberOfLeads.Size = New System.Drawing.Size(119, 17)
+        Me.lblNumberOfLeads.Size = New System.Drawing.Size(119, 19)
         Me.lblNumberOfLeads.TabIndex = 33
         Me.lblNumberOfLeads.Text = "0"
         Me.lblNumberOfLeads.TextAlign = System.Drawing.ContentAlignment.MiddleRight

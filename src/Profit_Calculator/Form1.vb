@@ -173,15 +173,15 @@ Public Class Form1
             Exit Sub
         End If
 
-        If IsNumeric(Me.txtCostPerLead.Text) = False Then
-            MsgBox("Please enter a valid number for Cost Per Lead", MsgBoxStyle.OkOnly, Me.Text)
-            Me.txtCostPerLead.Focus()
-            Exit Sub
-        End If
-
         If IsNumeric(Me.txtConversionRate.Text) = False Then
             MsgBox("Please enter a valid number for Conversion Rate", MsgBoxStyle.OkOnly, Me.Text)
             Me.txtConversionRate.Focus()
+            Exit Sub
+        End If
+
+        If IsNumeric(Me.txtCostPerLead.Text) = False Then
+            MsgBox("Please enter a valid number for Cost Per Lead", MsgBoxStyle.OkOnly, Me.Text)
+            Me.txtCostPerLead.Focus()
             Exit Sub
         End If
 
