@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 Public Class ProfitCalculatorTests
 
     Private Shared Function ResultTexts(myfrm As Profit_Calculator.Form1) As String()

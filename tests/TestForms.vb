@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports System.Resources
-
 ' The forms share one X display: tests run one at a time.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
