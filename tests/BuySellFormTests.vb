@@ -8,6 +8,12 @@ Public Class BuySellFormTests
             myfrm.TextBoxSold.Text = "100"
             myfrm.Button1.PerformClick()
             Assert.Equal("5", myfrm.TextBoxProfit.Text)
+            myfrm.TextBoxBought.Text = "90.25"
+            myfrm.Button1.PerformClick()
+            Assert.Equal("4.75", myfrm.TextBoxProfit.Text)
+            myfrm.TextBoxSold.Text = ""
+            Assert.Equal("Please enter valid numbers.", TextOfDialogAfter(AddressOf myfrm.Button1.PerformClick))
+            Assert.Equal("4.75", myfrm.TextBoxProfit.Text)
         End Using
     End Sub
 
@@ -19,6 +25,12 @@ Public Class BuySellFormTests
             myfrm.TextBoxProfitWanted.Text = "5"
             myfrm.ButtonCalculate2.PerformClick()
             Assert.Equal("100", myfrm.TextBoxSellingPrice.Text)
+            myfrm.TextBoxBought2.Text = "85.5"
+            myfrm.TextBoxProfitWanted.Text = "9.5"
+            myfrm.ButtonCalculate2.PerformClick()
+            Assert.Equal("100", myfrm.TextBoxSellingPrice.Text)
+            myfrm.TextBoxProfitWanted.Text = "five"
+            Assert.Equal("Please enter valid numbers.", TextOfDialogAfter(AddressOf myfrm.ButtonCalculate2.PerformClick))
         End Using
     End Sub
 

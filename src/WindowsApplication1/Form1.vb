@@ -1,11 +1,15 @@
 Namespace WindowsApplication1
 Public Class Form1
 
-    Dim Num1 As Integer
-    Dim Num2 As Integer
+    Dim Num1 As Double
+    Dim Num2 As Double
     Dim Answer As Double
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        If IsNumeric(TextBoxBought.Text) = False Or IsNumeric(TextBoxSold.Text) = False Then
+            MsgBox("Please enter valid numbers.", MsgBoxStyle.OkOnly, Me.Text)
+            Exit Sub
+        End If
         Num1 = TextBoxBought.Text
         Num2 = TextBoxSold.Text
         ' The 5% fee comes off the sale price: sold 100, bought 90 gives 5.
@@ -27,10 +31,14 @@ Public Class Form1
 
     End Sub
 
-    Dim Num3 As Integer
-    Dim Num4 As Integer
+    Dim Num3 As Double
+    Dim Num4 As Double
     Dim Answer2 As Double
     Private Sub ButtonCalculate2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCalculate2.Click
+        If IsNumeric(TextBoxBought2.Text) = False Or IsNumeric(TextBoxProfitWanted.Text) = False Then
+            MsgBox("Please enter valid numbers.", MsgBoxStyle.OkOnly, Me.Text)
+            Exit Sub
+        End If
         Num3 = TextBoxBought2.Text
         Num4 = TextBoxProfitWanted.Text
         ' Solves sold - 5% fee - bought = profit for sold, giving 20*(profit+bought)/19. Bought
