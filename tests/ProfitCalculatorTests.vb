@@ -13,7 +13,8 @@ Public Class ProfitCalculatorTests
 
     <Fact>
     Public Sub StartsFromTheShippedSettingsFile()
-        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        ' Other tests write their own settings file over the shipped one.
+        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "shipped.resx"), IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "resources.resx"), True)
         Using myfrm As New Profit_Calculator.Form1
             myfrm.Show()
             Assert.Equal("Profit Calculator", myfrm.Text)

@@ -5,11 +5,11 @@ Module TestForms
 
     Public ReadOnly strAdLinkNames As String() = {"txtAdLink728x90", "txtAdLink160x600_LEFT", "txtAdLink160x600_RIGHT"}
 
-    ' Writes a settings file into a new working folder and shows Profit_Calculator.Form1 from there.
-    ' Each ad link names a file of the link's own name in that folder.
+    ' Writes the settings file next to the program and shows Profit_Calculator.Form1 from a new working
+    ' folder. Each ad link names a file of the link's own name in that folder.
     Public Function ShowProfitCalculator(blnBottomAd As Boolean, blnLeftAd As Boolean, blnRightAd As Boolean) As Profit_Calculator.Form1
         Environment.CurrentDirectory = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"))).FullName
-        Using myrsxWriter As New ResXResourceWriter("resources.resx")
+        Using myrsxWriter As New ResXResourceWriter(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "resources.resx"))
             myrsxWriter.AddResource("txtName", "Test Calculator")
             myrsxWriter.AddResource("txtCompanyName", "Test Company")
             myrsxWriter.AddResource("chkInsertBottomAd", blnBottomAd)

@@ -29,10 +29,10 @@ Public Class Form1
 
         Dim myrsxResSet As ResXResourceSet
 
-        ' The relative name is resolved against the current working directory.
-        If File.Exists("resources.resx") Then
+        ' The settings file is read from the program's folder, whatever the working directory.
+        If File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "resources.resx")) Then
 
-            myrsxResSet = New ResXResourceSet("resources.resx")
+            myrsxResSet = New ResXResourceSet(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "resources.resx"))
             strSOFTWARENAME = myrsxResSet.GetString("txtName")
             strCompanyName = myrsxResSet.GetString("txtCompanyName")
             ' GetObject returns Object. A missing key gives Nothing, which converts to False.
@@ -195,15 +195,15 @@ Public Class Form1
             ' Conversion rate is entered as a percent. Worked example: goal 10000, price 50, rate
             ' 2, cost per click 0.5 gives 200 customers, 10000 visitors, $5,000 cost, $5,000
             ' profit and a 50% margin.
-            intNumberOfCustomers = CInt(CInt(Me.txtRevenueGoal.Text) / CDbl(Me.txtAvgSalesPrice.Text))
+            intNumberOfCustomers = CInt(CDec(Me.txtRevenueGoal.Text) / CDbl(Me.txtAvgSalesPrice.Text))
             ' A zero rate or price makes the Double quotient infinite, and CInt then throws
             ' OverflowException, which the Catch below reports.
             intNumberOfLeads = CInt(intNumberOfCustomers / CDbl(Me.txtConversionRate.Text) * 100)
             dblAdvertisingCost = CDec(Math.Round(CDbl(intNumberOfLeads * CDbl(Me.txtCostPerLead.Text)), 2))
-            dblNetProfit = CInt(Me.txtRevenueGoal.Text) - dblAdvertisingCost
+            dblNetProfit = CDec(Me.txtRevenueGoal.Text) - dblAdvertisingCost
             ' Math.Round keeps two places, but Convert.ToInt32 rounds again to a whole percent. A
             ' goal of 0 makes this Decimal division throw DivideByZeroException.
-            intProfitMargin = Convert.ToInt32(Math.Round(((dblNetProfit / CInt(Me.txtRevenueGoal.Text)) * 100), 2))
+            intProfitMargin = Convert.ToInt32(Math.Round(((dblNetProfit / CDec(Me.txtRevenueGoal.Text)) * 100), 2))
             Me.lblNumberOfLeads.Text = String.Format("{0:n0}", intNumberOfLeads)
             Me.lblNumberOfCustomers.Text = String.Format("{0:n0}", intNumberOfCustomers)
             Me.lblAdvertisingCost.Text = "$" + String.Format("{0:n}", dblAdvertisingCost)
