@@ -24,7 +24,7 @@ Public Class Form1
         blnZalnezoMachine = System.IO.Directory.Exists("C:\Users\zalnezo\Documents\Visual Studio 2017\Projects\RALVINEX en JALVAZO")
 
 
-        Dim strVERSION, strSOFTWARENAME As String
+        Dim strSOFTWARENAME As String
         Dim blnInsertBottomAd, blnInsertLeftAd, blnInsertRightAd As Boolean
 
         Dim myrsxResSet As ResXResourceSet
@@ -46,7 +46,7 @@ Public Class Form1
 
         Else
 
-            MsgBox("Required RESX file is missing. The software will close.", MsgBoxStyle.OkOnly + MsgBoxStyle.OkOnly, "Error")
+            MsgBox("Required RESX file is missing. The software will close.", MsgBoxStyle.OkOnly, "Error")
             KillApp()
 
         End If
@@ -190,7 +190,7 @@ Public Class Form1
         Try
 
             Dim intNumberOfCustomers, intNumberOfLeads As Integer
-            Dim dblAdvertisingCost, dblNetProfit As Decimal
+            Dim decAdvertisingCost, decNetProfit As Decimal
             Dim intProfitMargin As Integer
             ' Conversion rate is entered as a percent. Worked example: goal 10000, price 50, rate
             ' 2, cost per click 0.5 gives 200 customers, 10000 visitors, $5,000 cost, $5,000
@@ -199,15 +199,15 @@ Public Class Form1
             ' A zero rate or price makes the Double quotient infinite, and CInt then throws
             ' OverflowException, which the Catch below reports.
             intNumberOfLeads = CInt(intNumberOfCustomers / CDbl(Me.txtConversionRate.Text) * 100)
-            dblAdvertisingCost = CDec(Math.Round(CDbl(intNumberOfLeads * CDbl(Me.txtCostPerLead.Text)), 2))
-            dblNetProfit = CDec(Me.txtRevenueGoal.Text) - dblAdvertisingCost
+            decAdvertisingCost = CDec(Math.Round(intNumberOfLeads * CDbl(Me.txtCostPerLead.Text), 2))
+            decNetProfit = CDec(Me.txtRevenueGoal.Text) - decAdvertisingCost
             ' Math.Round keeps two places, but Convert.ToInt32 rounds again to a whole percent. A
             ' goal of 0 makes this Decimal division throw DivideByZeroException.
-            intProfitMargin = Convert.ToInt32(Math.Round(((dblNetProfit / CDec(Me.txtRevenueGoal.Text)) * 100), 2))
+            intProfitMargin = Convert.ToInt32(Math.Round(((decNetProfit / CDec(Me.txtRevenueGoal.Text)) * 100), 2))
             Me.lblNumberOfLeads.Text = String.Format("{0:n0}", intNumberOfLeads)
             Me.lblNumberOfCustomers.Text = String.Format("{0:n0}", intNumberOfCustomers)
-            Me.lblAdvertisingCost.Text = "$" + String.Format("{0:n}", dblAdvertisingCost)
-            Me.lblNetProfit.Text = "$" + String.Format("{0:n}", dblNetProfit)
+            Me.lblAdvertisingCost.Text = "$" + String.Format("{0:n}", decAdvertisingCost)
+            Me.lblNetProfit.Text = "$" + String.Format("{0:n}", decNetProfit)
             Me.lblProfitMargin.Text = String.Format("{0:n0}", intProfitMargin) + "%"
             ' Drops zero cents, so "$5,000.00" shows as "$5,000", while "$5,000.50" is kept.
             Me.lblAdvertisingCost.Text = Replace(Me.lblAdvertisingCost.Text, ".00", "")
